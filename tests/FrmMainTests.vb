@@ -30,11 +30,15 @@ Public Class FrmMainTests
         Return Form.Controls(Name).Text
     End Function
 
+    Private Function Outputs() As String()
+        Return {Shown("lblLeftOutput"), Shown("lblCenterOutput"), Shown("lblRightOutput")}
+    End Function
+
     <Fact>
     Public Sub ShowsLeftCenterAndRightCharacters()
         Input.Text = "HarryPotter"
         Characters.Value = 5
-        Assert.Equal({"Harry", "ryPot", "otter"}, {Shown("lblLeftOutput"), Shown("lblCenterOutput"), Shown("lblRightOutput")})
+        Assert.Equal({"Harry", "ryPot", "otter"}, Outputs())
     End Sub
 
     <Fact>
@@ -45,7 +49,7 @@ Public Class FrmMainTests
         Assert.Equal(3D, Characters.Value)
         Assert.Equal("Too many characters requested!", ErrorLabel.Text)
         Assert.Equal(Color.Tomato, ErrorLabel.BackColor)
-        Assert.Equal({"abc", "abc", "abc"}, {Shown("lblLeftOutput"), Shown("lblCenterOutput"), Shown("lblRightOutput")})
+        Assert.Equal({"abc", "abc", "abc"}, Outputs())
 
         Characters.Value = 2
         Assert.Equal("", ErrorLabel.Text)
@@ -63,7 +67,8 @@ Public Class FrmMainTests
         Characters.Value = 5
         DirectCast(Form.Controls("btnClear"), Button).PerformClick()
         Assert.Equal(0D, Characters.Value)
-        Assert.Equal({"", "", "", ""}, {Input.Text, Shown("lblLeftOutput"), Shown("lblCenterOutput"), Shown("lblRightOutput")})
+        Assert.Equal("", Input.Text)
+        Assert.Equal({"", "", ""}, Outputs())
         Assert.Equal({"Input String", "Display # of Char", "Center", "Left", "Right"},
                      {Shown("Label1"), Shown("Label2"), Shown("Label3"), Shown("Label4"), Shown("Label5")})
     End Sub
