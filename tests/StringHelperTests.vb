@@ -1,6 +1,7 @@
 Public Class StringHelperTests
 
     Private ReadOnly Helper As New StringHelper
+    Private ReadOnly EveryOption As StringHelper.GetCharacterOptions() = {StringHelper.GetCharacterOptions.Left, StringHelper.GetCharacterOptions.Center, StringHelper.GetCharacterOptions.Right}
 
     <Fact>
     Public Sub CenterRoundsHalfToEven()
@@ -10,14 +11,14 @@ Public Class StringHelperTests
 
     <Fact>
     Public Sub CountOfZeroGivesEmptyStrings()
-        For Each GetOption In {StringHelper.GetCharacterOptions.Left, StringHelper.GetCharacterOptions.Center, StringHelper.GetCharacterOptions.Right}
+        For Each GetOption In EveryOption
             Assert.Equal("", Helper.GetCharacters("HarryPotter", GetOption, 0))
         Next
     End Sub
 
     <Fact>
     Public Sub CountLargerThanTextThrows()
-        For Each GetOption In {StringHelper.GetCharacterOptions.Left, StringHelper.GetCharacterOptions.Center, StringHelper.GetCharacterOptions.Right}
+        For Each GetOption In EveryOption
             Assert.Throws(Of ArgumentOutOfRangeException)(Function() Helper.GetCharacters("abc", GetOption, 5))
         Next
     End Sub
