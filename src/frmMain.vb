@@ -149,8 +149,9 @@ Public Class frmMain
 
         ' The text box is emptied first, so any ValueChanged raised here sees a length of 0 and
         ' shows empty results. If the value is already 0, no event fires, which is why the loop
-        ' clears the output labels itself.
+        ' clears the output labels itself and the error message is recalled here.
         nudCharacters.Value = 0
+        RecallErrorMessage()
 
         ResetVariables()
 

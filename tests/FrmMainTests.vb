@@ -71,6 +71,11 @@ Public Class FrmMainTests
         Assert.Equal({"", "", ""}, Outputs())
         Assert.Equal({"Input String", "Display # of Char", "Center", "Left", "Right"},
                      {Shown("Label1"), Shown("Label2"), Shown("Label3"), Shown("Label4"), Shown("Label5")})
+
+        Characters.Value = 1
+        DirectCast(Form.Controls("btnClear"), Button).PerformClick()
+        Assert.Equal("", Shown("lblError"))
+        Assert.Equal(Color.Gainsboro, Form.Controls("lblError").BackColor)
     End Sub
 
 End Class
