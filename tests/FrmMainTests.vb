@@ -63,9 +63,11 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub ClearEmptiesInputAndOutputsButKeepsCaptions()
+        Dim ClearButton = DirectCast(Form.Controls("btnClear"), Button)
+        Dim ErrorLabel = Form.Controls("lblError")
         Input.Text = "HarryPotter"
         Characters.Value = 5
-        DirectCast(Form.Controls("btnClear"), Button).PerformClick()
+        ClearButton.PerformClick()
         Assert.Equal(0D, Characters.Value)
         Assert.Equal("", Input.Text)
         Assert.Equal({"", "", ""}, Outputs())
@@ -73,9 +75,9 @@ Public Class FrmMainTests
                      {Shown("Label1"), Shown("Label2"), Shown("Label3"), Shown("Label4"), Shown("Label5")})
 
         Characters.Value = 1
-        DirectCast(Form.Controls("btnClear"), Button).PerformClick()
-        Assert.Equal("", Shown("lblError"))
-        Assert.Equal(Color.Gainsboro, Form.Controls("lblError").BackColor)
+        ClearButton.PerformClick()
+        Assert.Equal("", ErrorLabel.Text)
+        Assert.Equal(Color.Gainsboro, ErrorLabel.BackColor)
     End Sub
 
 End Class
